@@ -1,0 +1,15 @@
+Public Class Dialog1
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBut.Click
+        Me.Close()
+    End Sub
+
+    Private Sub SaveBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveBut.Click
+        ' Items.Add returns the new item's index, so the setting stores that index as text.
+        My.Settings.OptGameSave = CStr(Form1.GameDir.Items.Add(GameName.Text))
+    End Sub
+
+    Private Sub OkBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkBut.Click
+        Me.Close()
+    End Sub
+End Class
