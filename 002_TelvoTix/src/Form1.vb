@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Dim games As String = "games"
+    Friend games As String = "games"
     Dim f As String = "F/"
     Private Sub IPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPToolStripMenuItem.Click
         ip_settings.Show()
