@@ -112,11 +112,11 @@ Public Class Form1Tests
     <Fact>
     Sub DeleteGameEntryRemovesTheSelectedEntry()
         Start(Sub(f)
-                  f.GameDir.Items.AddRange({"Halo 2 Clean", "Halo 2 Modded"})
-                  f.GameDir.SelectedItem = "Halo 2 Clean"
+                  f.GameDir.Items.AddRange({"Delete me", "Keep me"})
+                  f.GameDir.SelectedItem = "Delete me"
                   f.Delete.PerformClick()
-                  Assert.DoesNotContain("Halo 2 Clean", f.GameDir.Items.Cast(Of String)())
-                  Assert.Contains("Halo 2 Modded", f.GameDir.Items.Cast(Of String)())
+                  Assert.DoesNotContain("Delete me", f.GameDir.Items.Cast(Of String)())
+                  Assert.Contains("Keep me", f.GameDir.Items.Cast(Of String)())
               End Sub)
     End Sub
 

@@ -65,6 +65,7 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
 
         BrowseModded.ShowDialog()
+        ModdedMaps.Text = BrowseModded.SelectedPath
 
     End Sub
 
