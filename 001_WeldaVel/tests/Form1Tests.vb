@@ -150,9 +150,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub AboutOpensAboutBox1AndExitEndsTheProgram()
-        Dim form As Form1 = Nothing
         Start(Sub(f)
-                  form = f
                   Dim about As String = Nothing
                   Soon(Sub()
                            about = WeldaVel.My.MyProject.Forms.AboutBox1.LabelProductName.Text
