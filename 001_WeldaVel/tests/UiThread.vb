@@ -54,8 +54,8 @@ Friend Module UiThread
              End Sub)
     End Sub
 
-    ' Starts the program as its Main does, runs steps once its main window is up, closes that
-    ' window if the steps left it open, and returns when the program has ended.
+    ' Starts the program as its Main does, runs steps once its main window is up, closes every
+    ' window the steps left open, and returns when the program has ended.
     Sub RunProgram(ByVal app As Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal steps As Action)
         Dim failure As Exception = Nothing
         Dim idle As EventHandler = Nothing
