@@ -5,8 +5,8 @@ Public Class Dialog1
     End Sub
 
     Private Sub SaveBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveBut.Click
-        ' Items.Add returns the new item's index, so the setting stores that index as text.
-        My.Settings.OptGameSave = CStr(Form1.GameDir.Items.Add(GameName.Text))
+        Form1.GameDir.Items.Add(GameName.Text)
+        My.Settings.OptGameSave = GameName.Text
     End Sub
 
     Private Sub OkBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkBut.Click

@@ -36,17 +36,17 @@ Public Class Form1
 
     'This button allows a browse dialog to come up to pick a folder for where modded maps are stored
     Private Sub ModdedBrowseButt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModdedBrowseButt.Click
-        ModdedBrowse.ShowDialog()
-        ' SelectedPath is read whatever the dialog result. After Cancel it keeps the previous
-        ' pick, which is empty on first use.
-        ModdedDir.Text = ModdedBrowse.SelectedPath
+        If ModdedBrowse.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ModdedDir.Text = ModdedBrowse.SelectedPath
+        End If
     End Sub
 
 
     'This button allows a browse dialog to come up to pick a folder for where clean maps are stored
     Private Sub CleanBrowseButt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanBrowseButt.Click
-        CleanBrowse.ShowDialog()
-        CleanDir.Text = CleanBrowse.SelectedPath
+        If CleanBrowse.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            CleanDir.Text = CleanBrowse.SelectedPath
+        End If
 
     End Sub
 
@@ -92,7 +92,7 @@ Public Class Form1
         GameFolder1 = Trim(GameDir.Text)
 
         'finally combines all trimmed texts to form the website for the Xbox and runs in the Web Browser
-        StatusStrip1.Text = "ftp://" & user1 & ":" & Pass1 & "@" & IP1 & "/" & CurrentDir1 & "/games/" & GameFolder1 & "/maps"
+        StatusStrip1.Text = "ftp://" & Uri.EscapeDataString(user1) & ":" & Uri.EscapeDataString(Pass1) & "@" & IP1 & "/" & CurrentDir1 & "/games/" & GameFolder1 & "/maps"
         XboxWB.Navigate(StatusStrip1.Text)
         Return
     End Sub
@@ -101,9 +101,7 @@ Public Class Form1
         My.Settings.UserSave = User.Text
         My.Settings.PassSave = Pass.Text
         My.Settings.IPSave = IP.Text
-        ' Only the first list entry is saved, not the selected or typed text. If Delete has
-        ' emptied the list, Item(0) throws.
-        My.Settings.GameSave = CStr(GameDir.Items.Item(0))
+        My.Settings.GameSave = GameDir.Text
         My.Settings.FolderSave = FolderDir.Text
     End Sub
 
@@ -116,8 +114,7 @@ Public Class Form1
         User.Text = My.Settings.UserDelete
         Pass.Text = My.Settings.PassDelete
         IP.Text = My.Settings.IPDelete
-        ' This replaces the first entry in place, and it throws when the list is empty.
-        GameDir.Items.Item(0) = My.Settings.GameDelete
+        GameDir.Text = My.Settings.GameDelete
         FolderDir.Text = My.Settings.FolderDelete
     End Sub
 
@@ -135,15 +132,17 @@ Public Class Form1
     'These 2 sections are just in the case that a divider is changed to where a button is not present, but is needed...effectively this can be done in a menu item instead
     Private Sub CleanToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanToolStripMenuItem1.Click
         'This button allows a browse dialog to come up to pick a folder for where clean maps are stored
-        CleanBrowse.ShowDialog()
-        CleanDir.Text = CleanBrowse.SelectedPath
+        If CleanBrowse.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            CleanDir.Text = CleanBrowse.SelectedPath
+        End If
     End Sub
 
     Private Sub ModdedToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModdedToolStripMenuItem1.Click
         'This button allows a browse dialog to come up to pick a folder for where modded maps are stored
-        ModdedBrowse.ShowDialog()
         ' This does the same as the browse button, for when the button is hidden by the divider.
-        ModdedDir.Text = ModdedBrowse.SelectedPath
+        If ModdedBrowse.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ModdedDir.Text = ModdedBrowse.SelectedPath
+        End If
     End Sub
 
     'These next 3 sections just refresh the WebBrowsers

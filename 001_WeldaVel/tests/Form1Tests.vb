@@ -45,7 +45,9 @@ Public Class Form1Tests
                   f.User.Text = "user" & stamp
                   f.Pass.Text = "pass" & stamp
                   f.IP.Text = "ip" & stamp
-                  f.GameDir.Items.Item(0) = "game" & stamp
+                  f.GameDir.SelectedIndex = 0
+                  f.Delete.PerformClick()
+                  f.GameDir.Text = "game" & stamp
                   f.FolderDir.Text = "F/"
                   f.SaveXBS.PerformClick()
                   f.ExitToolStripMenuItem.PerformClick()
@@ -102,7 +104,7 @@ Public Class Form1Tests
                   f.OptionsToolStripMenuItem.PerformClick()
                   Assert.True(shownAfterSave)
                   Assert.Equal("Halo 2 Modded", f.GameDir.Items(f.GameDir.Items.Count - 1))
-                  Assert.Equal(CStr(f.GameDir.Items.Count - 1), Settings.OptGameSave)
+                  Assert.Equal("Halo 2 Modded", Settings.OptGameSave)
                   Soon(Sub() WeldaVel.My.MyProject.Forms.Dialog1.CancelBut.PerformClick())
                   f.OptionsToolStripMenuItem.PerformClick()
                   Assert.False(WeldaVel.My.MyProject.Forms.Dialog1.Visible)
@@ -132,9 +134,11 @@ Public Class Form1Tests
                  Settings.FolderDelete = "folder?"
              End Sub)
         Start(Sub(f)
+                  f.GameDir.SelectedIndex = 0
+                  f.Delete.PerformClick()
                   f.DeleteAllSavedSettingsToolStripMenuItem.PerformClick()
                   Assert.Equal({"clean?", "modded?", "user?", "pass?", "ip?", "folder?", "game?"},
-                               {f.CleanDir.Text, f.ModdedDir.Text, f.User.Text, f.Pass.Text, f.IP.Text, f.FolderDir.Text, CStr(f.GameDir.Items(0))})
+                               {f.CleanDir.Text, f.ModdedDir.Text, f.User.Text, f.Pass.Text, f.IP.Text, f.FolderDir.Text, f.GameDir.Text})
               End Sub)
     End Sub
 
