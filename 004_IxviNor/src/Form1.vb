@@ -30,7 +30,7 @@ Public Class Form1
 
         ' Must be built in exactly the same format as in Button1_Click. Otherwise the two never
         ' match and Dialog2 appears on every connect.
-        Dim testLink As String = "ftp://" & Human & ":" & Secret & "@" & IP & "/" & GameDirectory & "/" & GameName & "/maps"
+        Dim testLink As String = "ftp://" & Uri.EscapeDataString(Human) & ":" & Uri.EscapeDataString(Secret) & "@" & IP & "/" & GameDirectory & "/" & GameName & "/maps"
         'in the future, will have added the modded directory, needs to be revised properly
         If Not xbox360Link = testLink Then
             Dialog2.Show()
@@ -47,12 +47,12 @@ Public Class Form1
         Dim Secret As String = Password.Text
         Dim GameDirectory As String = GamesDirectory.Text
         Dim GameName As String = NameGames.Text
-        Info.Text = "ftp://" & Human & ":" & Secret & "@" & IP & "/" & GameDirectory & "/" & GameName & "/maps"
+        Info.Text = "ftp://" & Uri.EscapeDataString(Human) & ":" & Uri.EscapeDataString(Secret) & "@" & IP & "/" & GameDirectory & "/" & GameName & "/maps"
         'Save System'
         My.Settings.IPSave = IPAddress.Text
-        ' Only the first list entry is kept, and Form1_Load adds it back as the single item. If
-        ' the list is empty, this line throws before the lines below it run.
-        My.Settings.GameNamesSave = CStr(NameGames.Items.Item(0))
+        ' Only the first list entry is kept, and Form1_Load adds it back as the single item. An
+        ' emptied list keeps an empty entry, as on the first start.
+        My.Settings.GameNamesSave = If(NameGames.Items.Count > 0, CStr(NameGames.Items.Item(0)), "")
         My.Settings.GameSave = NameGames.Text
         My.Settings.UserSave = UserName.Text
         My.Settings.PassSave = Password.Text
@@ -64,8 +64,9 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
 
-        BrowseModded.ShowDialog()
-        ModdedMaps.Text = BrowseModded.SelectedPath
+        If BrowseModded.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ModdedMaps.Text = BrowseModded.SelectedPath
+        End If
 
     End Sub
 

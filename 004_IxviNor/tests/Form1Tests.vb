@@ -68,6 +68,11 @@ Public Class Form1Tests
                   Assert.Equal({"ip" & stamp, "user" & stamp, "pass" & stamp, "F/Games", "game" & stamp},
                                {f.IPAddress.Text, f.UserName.Text, f.Password.Text, f.GamesDirectory.Text, f.NameGames.Text})
                   Assert.Equal({"game" & stamp}, f.NameGames.Items.Cast(Of String)())
+                  f.NameGames.SelectedIndex = 0
+                  f.Delete.PerformClick()
+                  f.UserName.Text = "emptied" & stamp
+                  f.Button1.PerformClick()
+                  Assert.Equal({"", "emptied" & stamp}, {Settings.GameNamesSave, Settings.UserSave})
               End Sub)
     End Sub
 
