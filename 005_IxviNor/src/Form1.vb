@@ -28,7 +28,7 @@ Public Class Form1
         ' The address is rebuilt from the current fields and compared with the one Configure
         ' Settings stored. Any field edited since then, or no configure at all, sends this to
         ' Dialog2, shown modeless.
-        If Info.Text = "ftp://" & UN & ":" & PW & "@" & IPA & "/" & PF & "/" & GN & "/maps" Then
+        If Info.Text = "ftp://" & Uri.EscapeDataString(UN) & ":" & Uri.EscapeDataString(PW) & "@" & IPA & "/" & PF & "/" & GN & "/maps" Then
             Exit Sub
         Else
             Dialog2.Show()
@@ -53,14 +53,13 @@ Public Class Form1
         Dim PF As String = GamesDirectory.Text
         Dim GN As String = NameGames.Text
 
-        Info.Text = "ftp://" & UN & ":" & PW & "@" & IPA & "/" & PF & "/" & GN & "/maps"
+        Info.Text = "ftp://" & Uri.EscapeDataString(UN) & ":" & Uri.EscapeDataString(PW) & "@" & IPA & "/" & PF & "/" & GN & "/maps"
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
-        BrowseModded.ShowDialog()
-        ' The dialog result is not checked, so cancelling still copies whatever SelectedPath
-        ' holds.
-        ModdedMaps.Text = BrowseModded.SelectedPath
+        If BrowseModded.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ModdedMaps.Text = BrowseModded.SelectedPath
+        End If
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -77,12 +76,12 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        My.Settings.TextSave = IPAddress.Text
-        My.Settings.TextSave = GamesDirectory.Text
-        My.Settings.TextSave = NameGames.Container
-        My.Settings.TextSave = UserName.Text
-        My.Settings.TextSave = Password.Text
-        My.Settings.TextSave = ModdedMaps.Text
+        IPAddress.Text = My.Settings.TextSave
+        GamesDirectory.Text = My.Settings.DirSave
+        NameGames.Text = My.Settings.GameSave
+        UserName.Text = My.Settings.UserSave
+        Password.Text = My.Settings.PassSave
+        ModdedMaps.Text = My.Settings.ModdedMapsSave
         My.Settings.Load = My.Settings.TextSave
     End Sub
 
@@ -92,11 +91,11 @@ Public Class Form1
 
     Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox2.Enter
         My.Settings.TextSave = IPAddress.Text
-        My.Settings.TextSave = GamesDirectory.Text
-        My.Settings.TextSave = NameGames.Container
-        My.Settings.TextSave = UserName.Text
-        My.Settings.TextSave = Password.Text
-        My.Settings.TextSave = ModdedMaps.Text
+        My.Settings.DirSave = GamesDirectory.Text
+        My.Settings.GameSave = NameGames.Text
+        My.Settings.UserSave = UserName.Text
+        My.Settings.PassSave = Password.Text
+        My.Settings.ModdedMapsSave = ModdedMaps.Text
         My.Settings.Load = My.Settings.TextSave
     End Sub
 

@@ -35,15 +35,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub StartWritesTheBoxesIntoTextSaveAndLoad()
+    Sub StartShowsTheSavedSettings()
         OnUi(Sub()
-                 Settings.TextSave = "before"
-                 Settings.Load = "before"
+                 Settings.TextSave = "127.0.0.1"
+                 Settings.DirSave = "E/Games"
+                 Settings.GameSave = "Halo 2"
+                 Settings.UserSave = "xbox"
+                 Settings.PassSave = "secret"
+                 Settings.ModdedMapsSave = "/maps/modded"
              End Sub)
         Start(Sub(f)
-                  Assert.True(f.Visible)
-                  Assert.Equal("", Settings.TextSave)
-                  Assert.Equal("", Settings.Load)
+                  Assert.Equal({"127.0.0.1", "E/Games", "Halo 2", "xbox", "secret", "/maps/modded"},
+                               {f.IPAddress.Text, f.GamesDirectory.Text, f.NameGames.Text, f.UserName.Text, f.Password.Text, f.ModdedMaps.Text})
+                  Assert.Equal("127.0.0.1", Settings.Load)
               End Sub)
     End Sub
 
@@ -82,23 +86,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub TypingTheIPAndEnteringTheXboxSettingsSetTextSaveAndLoadWhichExitSaves()
+    Sub TypingTheIPKeepsItAndEnteringTheXboxSettingsKeepsEveryBoxAfterExitAndANewStart()
         Dim stamp As String = Guid.NewGuid().ToString("N")
         Start(Sub(f)
                   f.IPAddress.Text = "ip" & stamp
                   Assert.Equal("ip" & stamp, Settings.TextSave)
                   Assert.Equal("True", Settings.Load)
+                  f.GamesDirectory.Text = "F/Games"
+                  f.NameGames.Text = "game" & stamp
+                  f.UserName.Text = "user" & stamp
+                  f.Password.Text = "pass" & stamp
                   f.ModdedMaps.Text = "/maps" & stamp
                   f.ActiveControl = f.ModdedMaps
                   f.ActiveControl = f.UserName
-                  Assert.Equal("/maps" & stamp, Settings.TextSave)
-                  Assert.Equal("/maps" & stamp, Settings.Load)
+                  Assert.Equal("ip" & stamp, Settings.Load)
                   f.ExitToolStripMenuItem.PerformClick()
               End Sub)
-        OnUi(Sub()
-                 Settings.Reload()
-                 Assert.Equal("/maps" & stamp, Settings.TextSave)
-             End Sub)
+        OnUi(Sub() Settings.Reload())
+        Start(Sub(f) Assert.Equal({"ip" & stamp, "F/Games", "game" & stamp, "user" & stamp, "pass" & stamp, "/maps" & stamp},
+                                  {f.IPAddress.Text, f.GamesDirectory.Text, f.NameGames.Text, f.UserName.Text, f.Password.Text, f.ModdedMaps.Text}))
     End Sub
 
     <Fact>

@@ -66,6 +66,66 @@ Namespace My
                 Me("Load") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property DirSave() As String
+            Get
+                Return CType(Me("DirSave"),String)
+            End Get
+            Set
+                Me("DirSave") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property GameSave() As String
+            Get
+                Return CType(Me("GameSave"),String)
+            End Get
+            Set
+                Me("GameSave") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property UserSave() As String
+            Get
+                Return CType(Me("UserSave"),String)
+            End Get
+            Set
+                Me("UserSave") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property PassSave() As String
+            Get
+                Return CType(Me("PassSave"),String)
+            End Get
+            Set
+                Me("PassSave") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property ModdedMapsSave() As String
+            Get
+                Return CType(Me("ModdedMapsSave"),String)
+            End Get
+            Set
+                Me("ModdedMapsSave") = value
+            End Set
+        End Property
     End Class
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
