@@ -1,6 +1,6 @@
 Public Class Dialog1
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBut.Click
+    Private Sub CancelBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBut.Click
         Me.Close()
     End Sub
 

@@ -23,7 +23,7 @@ Public Class Form1
         StatusStrip1.Hide()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCS.Click
+    Private Sub SaveCS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCS.Click
         'Sets save path
         My.Settings.CleanSave = CleanDir.Text
         My.Settings.ModdedSave = ModdedDir.Text
@@ -65,7 +65,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameDir.SelectedIndexChanged
+    Private Sub GameDir_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameDir.SelectedIndexChanged
 
     End Sub
 

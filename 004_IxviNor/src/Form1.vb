@@ -62,7 +62,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
+    Private Sub BrowseModdedBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
 
         If BrowseModded.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ModdedMaps.Text = BrowseModded.SelectedPath
@@ -116,7 +116,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'browser step
         LocalWB.Navigate(ModdedMaps.Text)
         'End of Browser Step 1

@@ -56,7 +56,7 @@ Public Class Form1
         Info.Text = "ftp://" & Uri.EscapeDataString(UN) & ":" & Uri.EscapeDataString(PW) & "@" & IPA & "/" & PF & "/" & GN & "/maps"
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
+    Private Sub BrowseModdedBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseModdedBut.Click
         If BrowseModded.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             ModdedMaps.Text = BrowseModded.SelectedPath
         End If
@@ -112,7 +112,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         LocalWB.Navigate(ModdedMaps.Text)
     End Sub
 End Class
