@@ -40,7 +40,7 @@ namespace WindowsApplication1
 			this.EditToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.SettingsToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.InfoToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
-			this.ExitToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
+			this.WebBrowserToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.CopyCtrlCToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.PasteCtrlVToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.CutCtrlXToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
@@ -50,7 +50,7 @@ namespace WindowsApplication1
 			this.ConnectToToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.ConfigurationsToolStripMenuItem1 = new System.Windows.Forms.ToolStripMenuItem();
 			this.ComputerToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
-			this.ExitToolStripMenuItem1 = new System.Windows.Forms.ToolStripMenuItem();
+			this.ExitToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.ModdingDirectoryToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.OpenSetModdingDirectoryToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
 			this.Button1 = new System.Windows.Forms.Button();
@@ -115,8 +115,8 @@ namespace WindowsApplication1
 			//FileToolStripMenuItem
 			//
 			this.FileToolStripMenuItem.DropDownItems.AddRange(new System.Windows.Forms.ToolStripItem[] {
-				this.ExitToolStripMenuItem,
-				this.ExitToolStripMenuItem1
+				this.WebBrowserToolStripMenuItem,
+				this.ExitToolStripMenuItem
 			});
 			this.FileToolStripMenuItem.Name = "FileToolStripMenuItem";
 			this.FileToolStripMenuItem.Size = new System.Drawing.Size(40, 20);
@@ -150,11 +150,11 @@ namespace WindowsApplication1
 			this.InfoToolStripMenuItem.Size = new System.Drawing.Size(42, 20);
 			this.InfoToolStripMenuItem.Text = "Info";
 			//
-			//ExitToolStripMenuItem
+			//WebBrowserToolStripMenuItem
 			//
-			this.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem";
-			this.ExitToolStripMenuItem.Size = new System.Drawing.Size(166, 22);
-			this.ExitToolStripMenuItem.Text = "Web Browser";
+			this.WebBrowserToolStripMenuItem.Name = "WebBrowserToolStripMenuItem";
+			this.WebBrowserToolStripMenuItem.Size = new System.Drawing.Size(166, 22);
+			this.WebBrowserToolStripMenuItem.Text = "Web Browser";
 			//
 			//CopyCtrlCToolStripMenuItem
 			//
@@ -219,11 +219,11 @@ namespace WindowsApplication1
 			this.ComputerToolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.ComputerToolStripMenuItem.Text = "Computer";
 			//
-			//ExitToolStripMenuItem1
+			//ExitToolStripMenuItem
 			//
-			this.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1";
-			this.ExitToolStripMenuItem1.Size = new System.Drawing.Size(166, 22);
-			this.ExitToolStripMenuItem1.Text = "Exit";
+			this.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem";
+			this.ExitToolStripMenuItem.Size = new System.Drawing.Size(166, 22);
+			this.ExitToolStripMenuItem.Text = "Exit";
 			//
 			//ModdingDirectoryToolStripMenuItem
 			//
@@ -378,25 +378,25 @@ namespace WindowsApplication1
 			set { _FileToolStripMenuItem = value; }
 		}
 
-		internal System.Windows.Forms.ToolStripMenuItem _ExitToolStripMenuItem;
+		internal System.Windows.Forms.ToolStripMenuItem _WebBrowserToolStripMenuItem;
 
-		internal System.Windows.Forms.ToolStripMenuItem ExitToolStripMenuItem
+		internal System.Windows.Forms.ToolStripMenuItem WebBrowserToolStripMenuItem
 		{
 			[System.Diagnostics.DebuggerNonUserCode()]
-			get { return _ExitToolStripMenuItem; }
+			get { return _WebBrowserToolStripMenuItem; }
 
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			[System.Diagnostics.DebuggerNonUserCode()]
 			set
 			{
-				if (_ExitToolStripMenuItem != null)
+				if (_WebBrowserToolStripMenuItem != null)
 				{
-					_ExitToolStripMenuItem.Click -= ExitToolStripMenuItem_Click;
+					_WebBrowserToolStripMenuItem.Click -= WebBrowserToolStripMenuItem_Click;
 				}
-				_ExitToolStripMenuItem = value;
-				if (_ExitToolStripMenuItem != null)
+				_WebBrowserToolStripMenuItem = value;
+				if (_WebBrowserToolStripMenuItem != null)
 				{
-					_ExitToolStripMenuItem.Click += ExitToolStripMenuItem_Click;
+					_WebBrowserToolStripMenuItem.Click += WebBrowserToolStripMenuItem_Click;
 				}
 			}
 		}
@@ -532,25 +532,25 @@ namespace WindowsApplication1
 			set { _AboutFTPProToolStripMenuItem = value; }
 		}
 
-		internal System.Windows.Forms.ToolStripMenuItem _ExitToolStripMenuItem1;
+		internal System.Windows.Forms.ToolStripMenuItem _ExitToolStripMenuItem;
 
-		internal System.Windows.Forms.ToolStripMenuItem ExitToolStripMenuItem1
+		internal System.Windows.Forms.ToolStripMenuItem ExitToolStripMenuItem
 		{
 			[System.Diagnostics.DebuggerNonUserCode()]
-			get { return _ExitToolStripMenuItem1; }
+			get { return _ExitToolStripMenuItem; }
 
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			[System.Diagnostics.DebuggerNonUserCode()]
 			set
 			{
-				if (_ExitToolStripMenuItem1 != null)
+				if (_ExitToolStripMenuItem != null)
 				{
-					_ExitToolStripMenuItem1.Click -= ExitToolStripMenuItem1_Click;
+					_ExitToolStripMenuItem.Click -= ExitToolStripMenuItem_Click;
 				}
-				_ExitToolStripMenuItem1 = value;
-				if (_ExitToolStripMenuItem1 != null)
+				_ExitToolStripMenuItem = value;
+				if (_ExitToolStripMenuItem != null)
 				{
-					_ExitToolStripMenuItem1.Click += ExitToolStripMenuItem1_Click;
+					_ExitToolStripMenuItem.Click += ExitToolStripMenuItem_Click;
 				}
 			}
 		}

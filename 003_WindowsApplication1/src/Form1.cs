@@ -13,11 +13,11 @@ namespace WindowsApplication1
 		{
 			xboxwb.Refresh();
 		}
-		private void ExitToolStripMenuItem1_Click(object sender, System.EventArgs e)
+		private void ExitToolStripMenuItem_Click(object sender, System.EventArgs e)
 		{
 			this.Close();
 		}
-		private void ExitToolStripMenuItem_Click(object sender, System.EventArgs e)
+		private void WebBrowserToolStripMenuItem_Click(object sender, System.EventArgs e)
 		{
 			My.MyProject.Forms.Form2.Show();
 		}

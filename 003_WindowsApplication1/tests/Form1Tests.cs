@@ -53,14 +53,14 @@ namespace WindowsApplication1.Tests
 		{
 			Start(f =>
 			{
-				f.ExitToolStripMenuItem.PerformClick();
+				f.WebBrowserToolStripMenuItem.PerformClick();
 				var browser = My.MyProject.Forms.Form2;
 				Assert.True(browser.Visible);
-				f.ExitToolStripMenuItem.PerformClick();
+				f.WebBrowserToolStripMenuItem.PerformClick();
 				Assert.Same(browser, My.MyProject.Forms.Form2);
 				Assert.Equal(2, Application.OpenForms.Count);
 				browser.Close();
-				f.ExitToolStripMenuItem.PerformClick();
+				f.WebBrowserToolStripMenuItem.PerformClick();
 				Assert.NotSame(browser, My.MyProject.Forms.Form2);
 				Assert.True(My.MyProject.Forms.Form2.Visible);
 			});
@@ -71,7 +71,7 @@ namespace WindowsApplication1.Tests
 		{
 			Start(f =>
 			{
-				f.ExitToolStripMenuItem1.PerformClick();
+				f.ExitToolStripMenuItem.PerformClick();
 				Assert.True(f.IsDisposed);
 			});
 		}
