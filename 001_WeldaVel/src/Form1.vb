@@ -76,11 +76,6 @@ Public Class Form1
     'This button builds the FTP address of the Xbox and opens it in the Xbox WebBrowser
     Private Sub ConnectXB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectXB.Click
         Dim user1, Pass1, IP1, CurrentDir1, GameFolder1 As String
-        user1 = User.Text
-        Pass1 = Pass.Text
-        IP1 = IP.Text
-        CurrentDir1 = FolderDir.Text
-        GameFolder1 = GameDir.Text
 
         'trims the characters, also serves validation of checking
         user1 = Trim(User.Text)
@@ -94,7 +89,6 @@ Public Class Form1
         'finally combines all trimmed texts to form the website for the Xbox and runs in the Web Browser
         StatusStrip1.Text = "ftp://" & Uri.EscapeDataString(user1) & ":" & Uri.EscapeDataString(Pass1) & "@" & IP1 & "/" & CurrentDir1 & "/games/" & GameFolder1 & "/maps"
         XboxWB.Navigate(StatusStrip1.Text)
-        Return
     End Sub
 
     Private Sub SaveXBS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveXBS.Click

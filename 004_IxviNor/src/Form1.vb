@@ -57,7 +57,6 @@ Public Class Form1
         My.Settings.UserSave = UserName.Text
         My.Settings.PassSave = Password.Text
 
-        My.Settings.UserSave = UserName.Text
         My.Settings.DirSave = GamesDirectory.Text
 
     End Sub
